@@ -148,7 +148,7 @@ Public Class settings
         ' Setting this True first means a stored 0 below is a real change. That raises
         ' CheckedChanged, whose handler sets TrackBarControl2.Enabled.
         CheckEdit3.Checked = True
-        Select Case CheckEdit5.Checked
+        Select Case CheckEdit3.Checked
             Case True
                 Me.TrackBarControl2.Enabled = True
             Case False

@@ -36,6 +36,8 @@ Module Driver
                     End Sub))
             End Sub
         timer.Start()
+        ' The pointer waits in a corner: moved over a dialog, it raises mouse events of its own.
+        Cursor.Position = Point.Empty
         Try
             Dim result = openDialog()
             If failure IsNot Nothing Then Throw New Exception("A step failed: " & failure.Message, failure)

@@ -196,6 +196,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             Properties = New RepositoryItemTrackBar(Me)
+            AddHandler ValueChanged, Sub(sender, e) RaiseEvent EditValueChanged(Me, e)
         End Sub
 
         Public ReadOnly Property Properties As RepositoryItemTrackBar
@@ -217,11 +218,6 @@ Namespace DevExpress.XtraEditors
                 Me.Value = CInt(value)
             End Set
         End Property
-
-        Protected Overrides Sub OnValueChanged(ByVal e As EventArgs)
-            MyBase.OnValueChanged(e)
-            RaiseEvent EditValueChanged(Me, e)
-        End Sub
     End Class
 
     Public Class SpinEdit
@@ -231,6 +227,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             Properties = New RepositoryItemSpinEdit(Me)
+            AddHandler ValueChanged, Sub(sender, e) RaiseEvent EditValueChanged(Me, e)
         End Sub
 
         Public ReadOnly Property Properties As RepositoryItemSpinEdit
@@ -243,11 +240,6 @@ Namespace DevExpress.XtraEditors
                 Me.Value = CDec(value)
             End Set
         End Property
-
-        Protected Overrides Sub OnValueChanged(ByVal e As EventArgs)
-            MyBase.OnValueChanged(e)
-            RaiseEvent EditValueChanged(Me, e)
-        End Sub
     End Class
 
     Public Class ProgressBarControl
