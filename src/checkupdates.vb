@@ -54,7 +54,7 @@ Public Class checkupdates
 
         Dim UPD_ITM As ListViewItem
         UPD_ITM = New ListViewItem
-        Dim dir As String = Strings.Left(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData, InStrRev(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData, "\") - 1)
+        Dim dir As String = IO.Path.GetDirectoryName(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData)
         Dim CurrentMGRMD5 As String
         Dim LatestPatchVer As String
 
