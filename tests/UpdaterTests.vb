@@ -61,7 +61,7 @@ Public Class UpdaterTests
         Return Run(Function() checkupdates.DisplayUpdater("Blue"), steps)
     End Function
 
-    Private Shared Sub Press7(ByVal f As Form)
+    Private Shared Sub PressCheckOrUpdate(ByVal f As Form)
         CType(f, checkupdates).SimpleButton7.PerformClick()
     End Sub
 
@@ -69,7 +69,7 @@ Public Class UpdaterTests
     Public Sub CheckListsANewerVersionAndTrustedPrograms()
         Using server As New UpdateServer
             server.Serve("xprp_update.dat", UpdateFile("5.1.0", "0123456789abcdef0123456789abcdef"))
-            Show(AddressOf Press7,
+            Show(AddressOf PressCheckOrUpdate,
                  Sub(f)
                      Dim wizard = CType(f, checkupdates)
                      Assert.Equal({"XP Repair Pro  -  Version 5.1.0", "Startup Manager  -  Trusted Programs Update"}, wizard.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
@@ -87,7 +87,7 @@ Public Class UpdaterTests
         File.WriteAllText(Path.Combine(Downloads, "xprpdb.dat"), "trusted")
         Using server As New UpdateServer
             server.Serve("xprp_update.dat", UpdateFile(VALDETIA.Declares.myVER, VALDETIA.Common.MD5File(Path.Combine(Downloads, "xprpdb.dat"))))
-            Show(AddressOf Press7,
+            Show(AddressOf PressCheckOrUpdate,
                  Sub(f)
                      Dim wizard = CType(f, checkupdates)
                      Assert.Equal({"No updates are available."}, wizard.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
@@ -104,7 +104,7 @@ Public Class UpdaterTests
             server.Serve("xprp_update.dat", UpdateFile("5.1.0"))
             server.Serve("xprpdb.dat", Text.Encoding.ASCII.GetBytes("trusted"))
             server.Serve(Installer, File.ReadAllBytes(Path.Combine(VALDETIA.Common.AppPath, Installer)))
-            Dim result = Show(AddressOf Press7, AddressOf Press7,
+            Dim result = Show(AddressOf PressCheckOrUpdate, AddressOf PressCheckOrUpdate,
                               Sub(f)
                                   Assert.Equal("Install Update", f.Text)
                                   Press(f, "OK")
@@ -119,31 +119,37 @@ Public Class UpdaterTests
             Assert.StartsWith("Installer ran", File.ReadAllText(log))
 
             File.Delete(log)
-            result = Show(AddressOf Press7, AddressOf Press7,
-                          Sub(f) Press(f, "Cancel"),
-                          Sub(f)
-                              Assert.True(CType(f, checkupdates).SimpleButton7.Enabled)
-                              CType(f, checkupdates).SimpleButton8.PerformClick()
-                          End Sub)
+            result = Show(AddressOf PressCheckOrUpdate, AddressOf PressCheckOrUpdate,
+                          Sub(f) Press(f, "Cancel"), ReadyToTryAgain("Update Software"))
             Assert.Equal(checkupdates.KillApp.DontKill, result)
             Threading.Thread.Sleep(1000)
             Assert.False(File.Exists(log))
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Answers No to the "Update Failed" message, which offers the downloads page.
+    ''' </summary>
+    Private Shared Sub DeclineTheWebsite(ByVal f As Form)
+        Assert.Equal("Update Failed", f.Text)
+        CType(f, valdetiaMsg).btnNo.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Checks that the wizard's button is enabled again with buttonText, then closes the wizard.
+    ''' </summary>
+    Private Shared Function ReadyToTryAgain(ByVal buttonText As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim wizard = CType(f, checkupdates)
+                   Assert.True(wizard.SimpleButton7.Enabled)
+                   Assert.Equal(buttonText, wizard.SimpleButton7.Text)
+                   wizard.SimpleButton8.PerformClick()
+               End Sub
+    End Function
+
     <Fact>
     Public Sub ACheckWithNoServerListeningOffersTheWebsiteAndStaysReady()
-        Show(AddressOf Press7,
-             Sub(f)
-                 Assert.Equal("Update Failed", f.Text)
-                 CType(f, valdetiaMsg).btnNo.PerformClick()
-             End Sub,
-             Sub(f)
-                 Dim wizard = CType(f, checkupdates)
-                 Assert.True(wizard.SimpleButton7.Enabled)
-                 Assert.Equal("Check for Updates", wizard.SimpleButton7.Text)
-                 wizard.SimpleButton8.PerformClick()
-             End Sub)
+        Show(AddressOf PressCheckOrUpdate, AddressOf DeclineTheWebsite, ReadyToTryAgain("Check for Updates"))
         Assert.Null(Stored("updater", "lastcheck"))
     End Sub
 
@@ -151,17 +157,7 @@ Public Class UpdaterTests
     Public Sub AFileMissingOnTheServerOffersTheWebsiteAndStaysReady()
         Using server As New UpdateServer
             server.Serve("xprp_update.dat", UpdateFile("5.1.0"))
-            Show(AddressOf Press7, AddressOf Press7,
-                 Sub(f)
-                     Assert.Equal("Update Failed", f.Text)
-                     CType(f, valdetiaMsg).btnNo.PerformClick()
-                 End Sub,
-                 Sub(f)
-                     Dim wizard = CType(f, checkupdates)
-                     Assert.True(wizard.SimpleButton7.Enabled)
-                     Assert.Equal("Update Software", wizard.SimpleButton7.Text)
-                     wizard.SimpleButton8.PerformClick()
-                 End Sub)
+            Show(AddressOf PressCheckOrUpdate, AddressOf PressCheckOrUpdate, AddressOf DeclineTheWebsite, ReadyToTryAgain("Update Software"))
         End Using
     End Sub
 
