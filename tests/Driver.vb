@@ -4,7 +4,7 @@ Imports System.Reflection
 ''' Drives the library's modal dialogs as a user would. Each step runs on the newest open form,
 ''' one every 200 ms, from the message loop of the dialog that is showing, so a step that opens
 ''' another dialog hands the next step to it. A failed step, or a dialog still open 10 s after the
-''' last step, closes every form and fails the test.
+''' last step, closes every form and fails the test, and so does a dialog closed before its last step.
 ''' </summary>
 Module Driver
     Public Function Run(Of T)(ByVal openDialog As Func(Of T), ByVal ParamArray steps As Action(Of Form)()) As T
@@ -41,6 +41,7 @@ Module Driver
         Try
             Dim result = openDialog()
             If failure IsNot Nothing Then Throw New Exception("A step failed: " & failure.Message, failure)
+            If pending.Count > 0 Then Throw New Exception("The dialog closed with " & pending.Count & " steps left.")
             Return result
         Finally
             timer.Dispose()
@@ -111,4 +112,34 @@ Public MustInherit Class DialogTest
             Return key.GetValue(name)
         End Using
     End Function
+End Class
+
+''' <summary>
+''' The addresses that the browser stand-in (stubs/browser/xdg-open, on PATH for the test run) is
+''' asked to open while this lives.
+''' </summary>
+Friend NotInheritable Class Browser
+    Implements IDisposable
+
+    Private ReadOnly Log As String = Path.GetTempFileName()
+
+    Public Sub New()
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Log)
+    End Sub
+
+    ''' <summary>
+    ''' The addresses opened so far, after waiting up to 5 s for the first.
+    ''' </summary>
+    Public Function Opened() As String()
+        For attempt = 1 To 50
+            If New FileInfo(Log).Length > 0 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return File.ReadAllLines(Log)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Nothing)
+        File.Delete(Log)
+    End Sub
 End Class

@@ -172,19 +172,12 @@ Public Class SettingsTests
     ''' LaunchHelpfile: that it is called, and that the file ships, is what can be seen.
     ''' </summary>
     <Fact>
-    Public Sub LearnMoreOpensTheHelpFile()
-        Dim failure As Exception = Nothing
-        Show(Sub(f)
-                 Dim s = CType(f, settings)
-                 Try
-                     ClickLink(s.LinkLabel1)
-                 Catch ex As Reflection.TargetInvocationException
-                     failure = ex.InnerException
-                 End Try
-                 s.SimpleButton1.PerformClick()
-             End Sub)
-        Assert.IsType(Of ComponentModel.Win32Exception)(failure)
-        Assert.Contains("LaunchHelpfile", failure.StackTrace)
+    Public Sub LearnMoreOpensTheHelpFileAndStaysOpen()
+        Using browser As New Browser
+            Show(Sub(f) ClickLink(CType(f, settings).LinkLabel1),
+                 Sub(f) CType(f, settings).SimpleButton1.PerformClick())
+            Assert.Equal({VALDETIA.Common.AppPath & "help.html"}, browser.Opened())
+        End Using
         Assert.True(File.Exists(VALDETIA.Common.AppPath & "help.html"))
     End Sub
 End Class

@@ -148,8 +148,17 @@ Public Class UpdaterTests
     End Function
 
     <Fact>
-    Public Sub ACheckWithNoServerListeningOffersTheWebsiteAndStaysReady()
-        Show(AddressOf PressCheckOrUpdate, AddressOf DeclineTheWebsite, ReadyToTryAgain("Check for Updates"))
+    Public Sub ACheckWithNoServerListeningOpensTheDownloadsPageAndStaysReady()
+        Using browser As New Browser
+            Show(AddressOf PressCheckOrUpdate,
+                 Sub(f)
+                     Assert.Equal("Update Failed", f.Text)
+                     Press(f, "Download")
+                 End Sub,
+                 Sub(f) Assert.Equal("Status:  Could not reach the update server.", CType(f, checkupdates).BarStaticItem1.Caption),
+                 ReadyToTryAgain("Check for Updates"))
+            Assert.Equal({"http://www.updates.example/downloads"}, browser.Opened())
+        End Using
         Assert.Null(Stored("updater", "lastcheck"))
     End Sub
 

@@ -45,14 +45,26 @@ Namespace VALDETIA
         ''' Opens url in the user's browser.
         ''' </summary>
         Public Sub BrowseTo(ByVal url As String, ByVal arguments As String, ByVal newWindow As Boolean)
-            Process.Start(url)
+            OpenAddress(url)
         End Sub
 
         ''' <summary>
         ''' Opens the help file that ships beside this library.
         ''' </summary>
         Public Sub LaunchHelpfile()
-            Process.Start(AppPath & "help.html")
+            OpenAddress(AppPath & "help.html")
+        End Sub
+
+        ''' <summary>
+        ''' Opens a document or an address with the desktop's opener. On Unix, Mono no longer hands
+        ''' them on by itself, so xdg-open is started there, with the address as its one argument.
+        ''' </summary>
+        Private Sub OpenAddress(ByVal address As String)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                Process.Start(New ProcessStartInfo("xdg-open", """" & address & """") With {.UseShellExecute = False})
+            Else
+                Process.Start(address)
+            End If
         End Sub
     End Module
 End Namespace
