@@ -196,7 +196,7 @@ Public Class settings
                         ' AppPath followed directly by it.
                         ex = VALDETIA.Common.AppPath & (RichListView2.Items.Item(i).Tag)
                         'Write to the registry Run key
-                        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\" & Run, "XPRepairPro " & RichListView2.Items.Item(i).Text, ex)
+                        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\" & Run, "XPRP " & RichListView2.Items.Item(i).Text, ex)
                     End If
                 Next i
             End If

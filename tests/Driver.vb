@@ -89,7 +89,7 @@ Public MustInherit Class DialogTest
     Protected Sub New()
         Registry.CurrentUser.DeleteSubKeyTree("Software\VALDETIA", False)
         Using run = Registry.CurrentUser.CreateSubKey(RunKey)
-            For Each name In run.GetValueNames().Where(Function(n) n.StartsWith("XPRepairPro ") OrElse n.StartsWith("XPRP "))
+            For Each name In run.GetValueNames().Where(Function(n) n.StartsWith("XPRP "))
                 run.DeleteValue(name)
             Next
         End Using

@@ -95,10 +95,17 @@ Public Class SettingsTests
         Assert.Equal("iMaginary", Stored("Main", "Skin"))
         Assert.Equal("True", Stored("Settings", "Startup_Startup Program Manager"))
         Assert.Equal("False", Stored("Settings", "Startup_Disk Cleanup"))
-        Assert.Equal(VALDETIA.Common.AppPath & "ControlCenter.exe", StoredRun("XPRepairPro Control Center"))
-        Assert.Equal(VALDETIA.Common.AppPath & "StartupMgr.exe", StoredRun("XPRepairPro Startup Program Manager"))
-        Assert.Null(StoredRun("XPRepairPro Disk Cleanup"))
+        Assert.Equal(VALDETIA.Common.AppPath & "ControlCenter.exe", StoredRun("XPRP Control Center"))
+        Assert.Equal(VALDETIA.Common.AppPath & "StartupMgr.exe", StoredRun("XPRP Startup Program Manager"))
         Assert.Null(StoredRun("XPRP Disk Cleanup"))
+        ' Unchecked and saved again, a utility no longer starts with Windows.
+        Show(Sub(f)
+                 Dim s = CType(f, settings)
+                 s.RichListView2.Items(3).Checked = False
+                 s.SimpleButton2.PerformClick()
+             End Sub)
+        Assert.Null(StoredRun("XPRP Startup Program Manager"))
+        Assert.Equal(VALDETIA.Common.AppPath & "ControlCenter.exe", StoredRun("XPRP Control Center"))
     End Sub
 
     <Fact>
@@ -122,7 +129,7 @@ Public Class SettingsTests
              End Sub)
         Assert.Null(Stored("Settings", "StartMinimized"))
         Assert.Null(Stored("Settings", "Startup_Control Center"))
-        Assert.Null(StoredRun("XPRepairPro Control Center"))
+        Assert.Null(StoredRun("XPRP Control Center"))
     End Sub
 
     <Fact>
