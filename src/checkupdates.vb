@@ -27,6 +27,7 @@ Public Class checkupdates
         Dim updateForm = New checkupdates
         updateForm.DefaultLookAndFeel1.LookAndFeel.SetSkinStyle(Skin)
         updateForm.ShowDialog()
+        updateForm.Dispose()
         Return Killed
     End Function
 

@@ -21,6 +21,7 @@ Public Class frm_loading
         frm.LabelControl1.Text = label
         frm.Timer1.Interval = Time
         frm.ShowDialog()
+        frm.Dispose()
         Return DialogResult.OK
 
     End Function

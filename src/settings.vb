@@ -11,6 +11,7 @@ Public Class settings
         SettingsDialog.DefaultLookAndFeel1.LookAndFeel.SetSkinStyle(Skin)
 
         Dim dr As DialogResult = SettingsDialog.ShowDialog
+        SettingsDialog.Dispose()
         Return dr
     End Function
     ''' <summary>

@@ -169,7 +169,9 @@ Public Class valdetiaMsg
                 msg.btnCancel.TabIndex = 0
 
         End Select
-        Return msg.ShowDialog()
+        Dim result As DialogResult = msg.ShowDialog()
+        msg.Dispose()
+        Return result
 
     End Function
 

@@ -43,10 +43,12 @@ Public Class LoadingTests
     <Fact>
     Public Sub ShowsTheLabelAnimatesAndClosesItselfWithOK()
         Dim frames As New List(Of Image)
+        Dim shown As frm_loading = Nothing
         Dim watch = Diagnostics.Stopwatch.StartNew()
         Dim result = Run(Function() frm_loading.DisplayLoading(1500, "Working"),
                          Sub(f)
                              Dim loading = CType(f, frm_loading)
+                             shown = loading
                              Assert.Equal("Working", loading.LabelControl1.Text)
                              frames.Add(loading.LoadingGif.Image)
                          End Sub,
@@ -54,5 +56,6 @@ Public Class LoadingTests
         Assert.Equal(DialogResult.OK, result)
         Assert.InRange(watch.ElapsedMilliseconds, 1400, 5000)
         Assert.NotSame(frames(0), frames(1))
+        Assert.True(shown.IsDisposed)
     End Sub
 End Class
