@@ -175,9 +175,9 @@ CleanUp:
 
         LatestVersion = Strings.Right(UPD(0), 1) & "." & UPD(1) & "." & UPD(2)
         If UPD(0) = "Version=5" Then
-            If UPD(1) > localVER(1) Then
+            If Val(UPD(1)) > Val(localVER(1)) Then
                 isUPDATENEW = True
-            ElseIf UPD(2) > localVER(2) Then
+            ElseIf Val(UPD(1)) = Val(localVER(1)) AndAlso Val(UPD(2)) > Val(localVER(2)) Then
                 isUPDATENEW = True
             End If
         End If

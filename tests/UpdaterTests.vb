@@ -98,6 +98,32 @@ Public Class UpdaterTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Version parts are numbers: at 5.9.3, 5.10.0 is newer and 5.8.7 is not.
+    ''' </summary>
+    <Fact>
+    Public Sub CheckComparesTheVersionPartsAsNumbers()
+        Dim version = GetType(VALDETIA.Declares).GetField("myVER")
+        Dim own = version.GetValue(Nothing)
+        Dim listedFirst As New List(Of String)
+        version.SetValue(Nothing, "5.9.3")
+        Try
+            Using server As New UpdateServer
+                For Each offered In {"5.10.0", "5.8.7"}
+                    server.Serve("xprp_update.dat", UpdateFile(offered))
+                    Show(AddressOf PressCheckOrUpdate,
+                         Sub(f)
+                             listedFirst.Add(CType(f, checkupdates).ListView1.Items(0).Text)
+                             CType(f, checkupdates).SimpleButton8.PerformClick()
+                         End Sub)
+                Next
+            End Using
+        Finally
+            version.SetValue(Nothing, own)
+        End Try
+        Assert.Equal({"XP Repair Pro  -  Version 5.10.0", "Startup Manager  -  Trusted Programs Update"}, listedFirst)
+    End Sub
+
     <Fact>
     Public Sub UpdateDownloadsTheChecksAndRunsTheInstallerOnlyWhenConfirmed()
         Using server As New UpdateServer
