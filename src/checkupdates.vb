@@ -141,7 +141,7 @@ Public Class checkupdates
                     End If
                 Next
                 If ListView1.Items(0).Checked = True AndAlso InStr(ListView1.Items(0).Text, "XP Repair Pro") <> 0 Then
-                    Dim MSG As MsgBoxResult = MsgBox("XP Repair Pro will now exit to perform the update.", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Install Update")
+                    Dim MSG As MsgBoxResult = MsgBox("XP Repair Pro will now exit to perform the update.", MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, "Install Update")
                     If MSG = MsgBoxResult.Ok Then
                         Shell(dir & "\xprepairpro5_standard_x86.exe", AppWinStyle.NormalFocus)
                         checkupdates.Killed = KillApp.Kill
@@ -229,6 +229,7 @@ CleanUp:
         Return True
 L0:
         If fs IsNot Nothing Then fs.Close()
+        If myHttpWebResponse IsNot Nothing Then myHttpWebResponse.Close()
         Timer1.Enabled = True
         Return False
     End Function

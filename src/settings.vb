@@ -355,7 +355,7 @@ Public Class settings
             If Me.CheckEdit1.CheckState = VALDETIA.Registry.RegIntegerRead("Settings", "Priority_Enabled", 1) Then
                 If Me.TrackBarControl3.Value = VALDETIA.Registry.RegIntegerRead("Settings", "Priority_#", 1) Then
                     If Me.CheckEdit4.CheckState = VALDETIA.Registry.RegIntegerRead("Settings", "Confirm_Exit", 1) Then
-                        If Me.CheckEdit6.CheckState = VALDETIA.Registry.RegIntegerRead("Settings", "Confirm_URL", 0) Then
+                        If Me.CheckEdit6.CheckState = VALDETIA.Registry.RegIntegerRead("Settings", "Confirm_URL", 1) Then
 
 
                             If Me.CheckEdit2.CheckState = VALDETIA.Registry.RegIntegerRead("Settings", "StartMinimized", 0) Then
@@ -388,7 +388,7 @@ Public Class settings
                                                         'Auto repair
                                                         If Me.CheckEdit12.CheckState = VALDETIA.Registry.RegIntegerRead("Settings", "Repair_AutoRepair", 0) Then
                                                             'Start with wizard
-                                                            If Me.CheckEdit10.CheckState = VALDETIA.Registry.RegIntegerRead("Settings", "RegRepair_StartWithWizard", 1) Then
+                                                            If Me.CheckEdit10.CheckState = VALDETIA.Registry.RegIntegerRead("Settings", "RegRepair_StartWithWizard", 0) Then
                                                                 If Me.CheckEdit3.CheckState = VALDETIA.Registry.RegIntegerRead("Settings", "RegRepair_Transparency", 0) Then
                                                                     If Me.TrackBarControl2.Value = VALDETIA.Registry.RegIntegerRead("Settings", "RegRepair_TransparencyValue", 1) Then
                                                                         Me.SimpleButton4.Enabled = False
