@@ -19,7 +19,6 @@ Public Class settings
     ''' </summary>
     Public Run As String = VALDETIA.Declares.CurrentVersion & "\Run"
     Private Sub settings_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim one As Boolean = True
         ' Handlers fired while the controls are filled from the registry see this flag and skip
         ' AreAllSaved, so loading never enables Apply. It is Shared, so it covers every open
         ' instance.
@@ -100,7 +99,6 @@ Public Class settings
         CheckEdit6.Checked = VALDETIA.Registry.RegIntegerRead("Settings", "Confirm_URL", 1)
 
         'Start minimized
-        CheckEdit2.Checked = VALDETIA.Registry.RegIntegerRead("Settings", "StartMinimized", 0)
         CheckEdit2.Checked = VALDETIA.Registry.RegIntegerRead("Settings", "StartMinimized", 0)
         'Transparency
         CheckEdit5.Checked = VALDETIA.Registry.RegIntegerRead("Settings", "Transparency_Enabled", 0)
@@ -253,7 +251,6 @@ Public Class settings
     ''' Backup count can be edited only while backups are enabled.
     ''' </summary>
     Private Sub CheckEdit13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit13.CheckedChanged
-        Dim one As Boolean = True
         Select Case CheckEdit13.Checked
             Case True
                 SpinEdit1.Enabled = True
@@ -263,7 +260,6 @@ Public Class settings
         AreAllSaved()
     End Sub
     Private Sub CheckEdit1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit1.CheckedChanged
-        Dim one As Boolean = True
         Select Case CheckEdit1.Checked
             Case True
                 Me.TrackBarControl3.Enabled = True
@@ -273,7 +269,6 @@ Public Class settings
         AreAllSaved()
     End Sub
     Private Sub CheckEdit5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit5.CheckedChanged
-        Dim one As Boolean = True
         Select Case CheckEdit5.Checked
             Case True
                 Me.TrackBarControl1.Enabled = True
@@ -309,7 +304,6 @@ Public Class settings
         AreAllSaved()
     End Sub
     Private Sub CheckEdit8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit8.CheckedChanged
-        Dim one As Boolean = True
         ' Options 8 and 9 exclude each other. Clearing the other raises its handler, whose False
         ' branch does nothing, so this does not loop.
         Select Case CheckEdit8.Checked
@@ -320,7 +314,6 @@ Public Class settings
         AreAllSaved()
     End Sub
     Private Sub CheckEdit9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit9.CheckedChanged
-        Dim one As Boolean = True
         Select Case CheckEdit9.Checked
             Case True
                 CheckEdit8.Checked = False
@@ -329,7 +322,6 @@ Public Class settings
         AreAllSaved()
     End Sub
     Private Sub CheckEdit3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit3.CheckedChanged
-        Dim one As Boolean = True
         Select Case CheckEdit3.Checked
             Case True
                 Me.TrackBarControl2.Enabled = True
@@ -514,7 +506,6 @@ saved:
     ''' background.
     ''' </summary>
     Private Sub CheckEdit11_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit11.CheckedChanged
-        Dim one As Boolean = True
         Select Case CheckEdit11.Checked
             Case False
                 Me.RichListView2.Enabled = False
