@@ -505,7 +505,7 @@ saved:
     ''' Unchecking greys out the startup list and its labels. Checking restores the list's white
     ''' background.
     ''' </summary>
-    Private Sub CheckEdit11_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit11.CheckedChanged
+    Private Sub CheckEdit11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit11.CheckedChanged
         Select Case CheckEdit11.Checked
             Case False
                 Me.RichListView2.Enabled = False
@@ -527,11 +527,11 @@ saved:
     Private Sub RichListView2_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RichListView2.MouseMove
         AreAllSaved()
     End Sub
-    Private Sub ListView1_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RichListView2.MouseUp
+    Private Sub RichListView2_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RichListView2.MouseUp
         AreAllSaved()
     End Sub
 
-    Private Sub ListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichListView2.SelectedIndexChanged
+    Private Sub RichListView2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichListView2.SelectedIndexChanged
     End Sub
 
 End Class
