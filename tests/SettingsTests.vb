@@ -174,10 +174,6 @@ Public Class SettingsTests
         Assert.Equal("iMaginary", UserLookAndFeel.Default.SkinName)
     End Sub
 
-    ''' <summary>
-    ''' Mono finds no viewer for a file here, so Process.Start of the help file fails inside
-    ''' LaunchHelpfile: that it is called, and that the file ships, is what can be seen.
-    ''' </summary>
     <Fact>
     Public Sub LearnMoreOpensTheHelpFileAndStaysOpen()
         Using browser As New Browser
