@@ -25,7 +25,7 @@ Public Class settings
         Loading = True
         Dim i As Integer
         Dim FoundOne As Boolean
-        Dim tempname As String
+        Dim storedSkin As String
         Me.Icon = VALDETIA.Common.ReturnIcon(VALDETIA.Common.GetFileImage("res_16x16_arguments"))
         ' Keys must match the ImageKey strings set below. Item 4 uses "5", and there is no "4".
         Me.ProgramList.Images.Add("0", VALDETIA.Common.GetFileImage("res_xprp4_16x16_icon"))
@@ -118,12 +118,12 @@ Public Class settings
             Me.ComboBoxEdit1.Properties.Items.Add(skin.SkinName) 'This will add every skin name in the collection to the combobox.
             'if current theme is this one
             If VALDETIA.Registry.RegStringRead("Main", "Skin", "iMaginary") = skin.SkinName Then
-                tempname = skin.SkinName
+                storedSkin = skin.SkinName
             End If
         Next skin
-        ' If the stored skin is not among the registered skins, tempname stays Nothing and no item
+        ' If the stored skin is not among the registered skins, storedSkin stays Nothing and no item
         ' is selected.
-        ComboBoxEdit1.SelectedItem = tempname
+        ComboBoxEdit1.SelectedItem = storedSkin
 
 
         CheckEdit7.Checked = VALDETIA.Registry.RegIntegerRead("Settings", "Tray_DisplayIcon", 1)
@@ -162,7 +162,7 @@ Public Class settings
         Me.SimpleButton4.Enabled = False
     End Sub
     Private Function SaveSettings() As Boolean
-        Dim ex As String
+        Dim exePath As String
         ' Deletes the "XPRP "-prefixed Run value for every listed utility before anything is
         ' written.
         For i As Integer = 0 To Me.RichListView2.Items.Count - 1
@@ -171,15 +171,15 @@ Public Class settings
         ' With Start with Windows off, nothing is written to Run and the Startup_ flags are left
         ' as they were.
         If Me.CheckEdit11.Checked = True Then
-            Dim allchecked As Integer
+            Dim checkedCount As Integer
             For i As Integer = 0 To Me.RichListView2.Items.Count - 1
                 If Me.RichListView2.Items.Item(i).Checked = True Then
-                    allchecked += 1
+                    checkedCount += 1
                 End If
             Next i
             ' Returning here writes no other setting, and the Run values deleted above stay
             ' deleted. It switches to the Main tab, where the list is.
-            If allchecked < 1 Then
+            If checkedCount < 1 Then
                 valdetiaMsg.DisplayLocal("You must select at least one utility to start up when Windows starts.  Please check one item in the list.", "Select One Utility", valdetiaMsg.VALDETIAButtons.OK, VALDETIA.Common.GetFileImage("res_32x32_info"), MessageBoxDefaultButton.Button1, "OK", "OK", "OK")
                 XtraTabControl1.SelectedTabPageIndex = 0
                 Return False
@@ -193,9 +193,9 @@ Public Class settings
                     If RichListView2.Items.Item(i).Checked = True Then
                         ' Tag holds the executable file name set in the designer. The Run value is
                         ' AppPath followed directly by it.
-                        ex = VALDETIA.Common.AppPath & (RichListView2.Items.Item(i).Tag)
+                        exePath = VALDETIA.Common.AppPath & (RichListView2.Items.Item(i).Tag)
                         'Write to the registry Run key
-                        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\" & Run, "XPRP " & RichListView2.Items.Item(i).Text, ex)
+                        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\" & Run, "XPRP " & RichListView2.Items.Item(i).Text, exePath)
                     End If
                 Next i
             End If
@@ -361,16 +361,16 @@ Public Class settings
                                                     If Me.ComboBoxEdit1.SelectedItem <> VALDETIA.Registry.RegStringRead("Main", "Skin", "iMaginary") Then GoTo notsave
 
                                                     'Check run start programs
-                                                    Dim startereg As String
-                                                    Dim starteg As String
+                                                    Dim storedStartup As String
+                                                    Dim checkedStartup As String
                                                     For i As Integer = 0 To Me.RichListView2.Items.Count - 1
                                                         ' A Boolean assigned to a String becomes "True" or
                                                         ' "False". The startup flags must therefore be
                                                         ' stored as that text for the compare below to
                                                         ' match. A missing value reads as "False".
-                                                        starteg = Me.RichListView2.Items.Item(i).Checked
-                                                        startereg = VALDETIA.Registry.RegStringRead("Settings", "Startup_" & RichListView2.Items.Item(i).Text, "False")
-                                                        If starteg <> startereg Then GoTo notsave
+                                                        checkedStartup = Me.RichListView2.Items.Item(i).Checked
+                                                        storedStartup = VALDETIA.Registry.RegStringRead("Settings", "Startup_" & RichListView2.Items.Item(i).Text, "False")
+                                                        If checkedStartup <> storedStartup Then GoTo notsave
                                                     Next i
                                                     'Continue checking rest
                                                     'Backups enabled
@@ -414,25 +414,25 @@ saved:
     End Function
 
     Private Sub TrackBarControl3_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarControl3.EditValueChanged
-        Dim templabel As String
+        Dim priorityName As String
         ' The track bar runs 0 to 5, with one priority name per step. Any other value shows "Low".
         Select Case TrackBarControl3.Value
             Case 0
-                templabel = "Low"
+                priorityName = "Low"
             Case 1
-                templabel = "Below Normal"
+                priorityName = "Below Normal"
             Case 2
-                templabel = "Normal"
+                priorityName = "Normal"
             Case 3
-                templabel = "Above Normal"
+                priorityName = "Above Normal"
             Case 4
-                templabel = "High"
+                priorityName = "High"
             Case 5
-                templabel = "Realtime"
+                priorityName = "Realtime"
             Case Else
-                templabel = "Low"
+                priorityName = "Low"
         End Select
-        Me.LabelControl14.Text = templabel
+        Me.LabelControl14.Text = priorityName
         AreAllSaved()
     End Sub
 
