@@ -36,13 +36,13 @@ Public Class valdetiaMsg
 
         ' The width measured while auto-sized is kept once AutoSize is off and the height is set
         ' by hand.
-        Dim tempsize As Integer
-        tempsize = LabelControl1.Width
+        Dim labelWidth As Integer
+        labelWidth = LabelControl1.Width
 
         LabelControl1.AutoSize = False
         ' Each line gets 15 pixels, so 3 lines give 45.
         LabelControl1.Height = txtPoruka.Lines.Length * 15
-        LabelControl1.Width = tempsize
+        LabelControl1.Width = labelWidth
 
 
         ' Under 38 means one or two lines. Buttons then keep a fixed row. Otherwise they sit 8
