@@ -73,7 +73,7 @@ Public Class checkupdates
         Select Case SimpleButton7.Text
             Case "Check for Updates"
                 ListView1.Items.Clear()
-                If scarica("http://www.updates.example/downloads/latest/xprp_update.dat", ProgressBarControl1, dir & "\xprp_update.dat") Then
+                If scarica(Domain("downloads/latest/xprp_update.dat"), ProgressBarControl1, dir & "\xprp_update.dat") Then
                     isNEWPATCH = isUPDATENEW(dir & "\xprp_update.dat", CurrentMGRMD5, LatestPatchVer, isMGRNEW)
 
                     If isNEWPATCH Then
